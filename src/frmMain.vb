@@ -95,7 +95,7 @@ Public Class frmMAIN
             LabelTempoTrascorso.Text = "Tempo rimanente: " & New DateTime(pTempoRimanente.Ticks).ToString("HH:mm:ss")
         End If
         ProgressBar1.Value = e.ProgressPercentage
-        If pDimensioneDownload = 0 AndAlso e.TotalBytesToReceive <> 0 Then
+        If pDimensioneDownload = 0 AndAlso e.TotalBytesToReceive > 0 Then
             pDimensioneDownload = e.TotalBytesToReceive
         End If
 
@@ -177,11 +177,16 @@ Public Class frmMAIN
                     If DownloadOK() Then
                         Dim prsInstall As New System.Diagnostics.Process()
                         prsInstall.StartInfo.FileName = pNomeFileLocale
+                        Err.Clear()
                         prsInstall.Start()
-                        prsInstall.WaitForExit()
-                        Dim utenteServizioWeb As New it.logical.www.ServiceLogical
-                        AggiungiProxy(utenteServizioWeb)
-                        utenteServizioWeb.Downloader_EndInstall(pGUID, pEmail)
+                        If Err.Number <> 0 Then
+                            MsgBox("Attenzione, non sono riuscito ad avviare l'installazione." & vbCrLf & Err.Description, MsgBoxStyle.Information, "Attenzione")
+                        Else
+                            prsInstall.WaitForExit()
+                            Dim utenteServizioWeb As New it.logical.www.ServiceLogical
+                            AggiungiProxy(utenteServizioWeb)
+                            utenteServizioWeb.Downloader_EndInstall(pGUID, pEmail)
+                        End If
 
                     Else
                         MsgBox("Attenzione, non sono riuscito a scaricare il programma." & vbCrLf & "Riprova in un secondo momento.", MsgBoxStyle.Information, "Attenzione")
