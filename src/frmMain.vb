@@ -31,7 +31,7 @@ Public Class frmMAIN
         pMyWebClient.CancelAsync()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMAIN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
 
         pGUID = System.Guid.NewGuid.ToString
@@ -49,14 +49,14 @@ Public Class frmMAIN
 
         initForm()
 
-        AddHandler pMyWebClient.DownloadFileCompleted, AddressOf DownloadFileCallback2
+        AddHandler pMyWebClient.DownloadFileCompleted, AddressOf DownloadFileCallback
         AddHandler pMyWebClient.DownloadProgressChanged, AddressOf DownloadProgressCallback
 
         Avvia()
         ScaricaSetup()
     End Sub
 
-    Private Sub DownloadFileCallback2(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+    Private Sub DownloadFileCallback(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         On Error Resume Next
 
         If e.Cancelled Then
@@ -217,7 +217,7 @@ Public Class frmMAIN
     End Function
 
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAvanti.Click
+    Private Sub cmdAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAvanti.Click
         If pIndice >= 2 Then
             Exit Sub
         End If
@@ -225,12 +225,12 @@ Public Class frmMAIN
         Aggiorna()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIndietro.Click
+    Private Sub cmdIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIndietro.Click
         System.Windows.Forms.Application.Exit()
     End Sub
 
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelBottom.Paint
+    Private Sub PanelBottom_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelBottom.Paint
         e.Graphics.DrawLine(Pens.Silver, 0, 0, PanelBottom.Width, 0)
     End Sub
 
