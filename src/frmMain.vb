@@ -114,7 +114,7 @@ Public Class frmMAIN
         Dim utenteServizioWeb As New it.logical.www.ServiceLogical
         AggiungiProxy(utenteServizioWeb)
         utenteServizioWeb.Downloader_StartDownload(pGUID, pEmail, My.Computer.Info.OSFullName & "|" & Screen.PrimaryScreen.WorkingArea.Width.ToString & "x" & Screen.PrimaryScreen.WorkingArea.Height.ToString, My.Settings.Pacchetto, pNomeFileScaricare)
-        Dim codice As Integer = utenteServizioWeb.Downloader_Codice(pGUID, pEmail, pCodiceCliente)
+        utenteServizioWeb.Downloader_Codice(pGUID, pEmail, pCodiceCliente)
         utenteServizioWeb.Dispose()
 
     End Sub
