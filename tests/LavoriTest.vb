@@ -5,11 +5,11 @@ Imports System.Text
 Imports Microsoft.Win32
 Imports Xunit
 
-''' <summary>One test for each job of the program, through its window as the program opens it.</summary>
+''' <summary>One test for each thing the program does, through its window as the program opens it.</summary>
 Public Class LavoriTest
 
     <Fact>
-    Public Sub J1_SiApreLaFinestraColTitoloEIcona()
+    Public Sub SiApreLaFinestraColTitoloEIcona()
         Using banco As New Banco()
             banco.Avvia()
             Assert.Equal("Download di Prodotto", banco.SulForm(Function() banco.Finestra.Text))
@@ -18,7 +18,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J2_ScaricaIlFileCheIlServizioIndica()
+    Public Sub ScaricaIlFileCheIlServizioIndica()
         Using banco As New Banco()
             banco.Avvia()
             banco.AttendiDownload()
@@ -28,7 +28,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J2_SenzaIndirizzoDalServizioScaricaQuelloDelleImpostazioni()
+    Public Sub SenzaIndirizzoDalServizioScaricaQuelloDelleImpostazioni()
         Using banco As New Banco(conSetup:=False)
             Directory.CreateDirectory(Path.Combine(banco.Cartella, "files", "Altro"))
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Setup.exe"), Path.Combine(banco.Cartella, "files", "Altro", "Setup.exe"))
@@ -40,7 +40,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J3_LEmailDiRicordaLoginNewVaAlServizio()
+    Public Sub LEmailDiRicordaLoginNewVaAlServizio()
         Using banco As New Banco()
             File.WriteAllText(Path.Combine(Banco.Documenti, "RicordaLoginNew.txt"), "nuovo@example.com;segreta")
             File.WriteAllText(Path.Combine(Banco.Documenti, "RicordaLogin.txt"), "vecchio@example.com;segreta")
@@ -53,7 +53,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J3_SenzaRicordaLoginNewVaLEmailDiRicordaLogin()
+    Public Sub SenzaRicordaLoginNewVaLEmailDiRicordaLogin()
         Using banco As New Banco()
             File.WriteAllText(Path.Combine(Banco.Documenti, "RicordaLogin.txt"), "vecchio@example.com;segreta")
             banco.Avvia()
@@ -63,7 +63,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J4_IlSetupArrivaNeiDocumentiEAvantiSiAccende()
+    Public Sub IlSetupArrivaNeiDocumentiEAvantiSiAccende()
         Using banco As New Banco()
             banco.Avvia()
             banco.AttendiDownload()
@@ -73,7 +73,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J5_LeStatisticheDelDownloadHannoUnSoloGuid()
+    Public Sub LeStatisticheDelDownloadHannoUnSoloGuid()
         Using banco As New Banco()
             banco.Avvia()
             banco.AttendiDownload()
@@ -91,7 +91,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J6_AvantiEsegueIlSetupEChiudeIlProgramma()
+    Public Sub AvantiEsegueIlSetupEChiudeIlProgramma()
         Using banco As New Banco()
             banco.Avvia()
             banco.AttendiDownload()
@@ -103,7 +103,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J7_UnDownloadFallitoLoDiceELasciaSpentoAvanti()
+    Public Sub UnDownloadFallitoLoDiceELasciaSpentoAvanti()
         Using banco As New Banco(conSetup:=False)
             banco.Avvia()
             Assert.Contains("404", banco.Messaggio())
@@ -114,7 +114,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J8_ChiudereLaFinestraFermaIlDownload()
+    Public Sub ChiudereLaFinestraFermaIlDownload()
         Dim lento As New TcpListener(IPAddress.Loopback, 0)
         lento.Start()
         Dim servito = Threading.Tasks.Task.Run(Function()
@@ -138,7 +138,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J9_ConIlProxyLeChiamateArrivanoAttraversoIlProxy()
+    Public Sub ConIlProxyLeChiamateArrivanoAttraversoIlProxy()
         Using banco As New Banco()
             Banco.Imposta("Downloader_it_logical_www_ServiceLogical", "http://servizio.invalid:" & banco.Porta & "/ServiceLogical.asmx")
             Banco.Imposta("HoProxy", True)
@@ -155,7 +155,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J10_SenzaAbilitazioneValidaIlCodiceClienteEZero()
+    Public Sub SenzaAbilitazioneValidaIlCodiceClienteEZero()
         Using banco As New Banco()
             banco.Avvia()
             banco.AttendiDownload()
@@ -180,7 +180,7 @@ Public Class LavoriTest
     End Sub
 
     <Fact>
-    Public Sub J11_SonoConnessoQuandoLaReteCe()
+    Public Sub SonoConnessoQuandoLaReteCe()
         Assert.True(frmMAIN.SonoConnesso())
     End Sub
 End Class

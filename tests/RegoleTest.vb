@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Xunit
 
-''' <summary>The rules and error paths that the jobs rest on.</summary>
+''' <summary>The rules and error paths that the download and the install rest on.</summary>
 Public Class RegoleTest
 
     <Fact>
